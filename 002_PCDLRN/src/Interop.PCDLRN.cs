@@ -46,4 +46,26 @@ namespace PCDLRN
         [return: MarshalAs(UnmanagedType.Interface)]
         Page _Item(int Num);
     }
+
+    public enum ENUM_BUTTON_TYPE
+    {
+        Ok,
+        Cancel,
+        Yes
+    }
+
+    public enum ENUM_PRESS_BUTTON_RESULTS
+    {
+        Pressed,
+        NotFound
+    }
+
+    public enum BringToZPositionMode
+    {
+        Top
+    }
+
+    public interface Page
+    {
+    }
 }
