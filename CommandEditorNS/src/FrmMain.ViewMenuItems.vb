@@ -11,7 +11,7 @@ Partial Public Class FrmMain
 
     Private WithEvents smiSearchFor As ToolStripMenuItem
 
-    Private WithEvents smiSearchForKKield As ToolStripMenuItem
+    Private WithEvents smiSearchForKField As ToolStripMenuItem
 
     Private WithEvents smiCustomizeCurrentView As ToolStripMenuItem
 
